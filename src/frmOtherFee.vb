@@ -202,6 +202,7 @@ Public Class frmOtherFee
         End If
         If ToolStripComboBox1.Text = "自编号" Then
             If ToolStripTextBox1.Text <> "" Then
+                Me.OtherFeeTableAdapter.FillBySN(Me.DrabeDexDataSet1.OtherFee, ToolStripTextBox1.Text)
             End If
         End If
         If ToolStripComboBox1.Text = "厂牌" Then
