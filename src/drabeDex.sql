@@ -205,46 +205,46 @@ CREATE TABLE [YS] (
 )
 GO
 
-INSERT INTO [VehicleType] ([VehicleTypeName]) VALUES (N'合力')
-INSERT INTO [VehicleType] ([VehicleTypeName]) VALUES (N'杭叉')
-INSERT INTO [VehicleType] ([VehicleTypeName]) VALUES (N'丰田')
+INSERT INTO [VehicleType] ([VehicleTypeName]) VALUES (N'合力');
+INSERT INTO [VehicleType] ([VehicleTypeName]) VALUES (N'杭叉');
+INSERT INTO [VehicleType] ([VehicleTypeName]) VALUES (N'丰田');
 GO
 
 INSERT INTO [Vehicle] ([VehicleTypeID], [VehicleName], [Description], [Deposit], [DailyHireCharge], [8HoursHireCharge], [MonthHireCharge], [CCLX], [MoID], [QDFS], [ZiZhong], [ZWS], [ZWBJ], [CSZG], [QiSGD], [ZongKuan], [QL], [HL])
-VALUES (1, N'CPD15', N'1.5吨电动', 2000, 150, 120, 3000, N'电动平衡重', N'坐驾式', N'电动', N'2800', N'1500', N'1900', N'2050', N'3000', N'1080', N'18x7-8', N'15x4.5-8')
+VALUES (1, N'CPD15', N'1.5吨电动', 2000, 150, 120, 3000, N'电动平衡重', N'坐驾式', N'电动', N'2800', N'1500', N'1900', N'2050', N'3000', N'1080', N'18x7-8', N'15x4.5-8');
 INSERT INTO [Vehicle] ([VehicleTypeID], [VehicleName], [Description], [Deposit], [DailyHireCharge], [8HoursHireCharge], [MonthHireCharge], [CCLX], [MoID], [QDFS], [ZiZhong], [ZWS], [ZWBJ], [CSZG], [QiSGD], [ZongKuan], [QL], [HL])
-VALUES (1, N'CPCD30', N'3吨内燃', 3000, 200, 160, 4500, N'内燃平衡重', N'坐驾式', N'柴油', N'4300', N'3000', N'2400', N'2100', N'3000', N'1220', N'28x9-15', N'6.5-10')
+VALUES (1, N'CPCD30', N'3吨内燃', 3000, 200, 160, 4500, N'内燃平衡重', N'坐驾式', N'柴油', N'4300', N'3000', N'2400', N'2100', N'3000', N'1220', N'28x9-15', N'6.5-10');
 INSERT INTO [Vehicle] ([VehicleTypeID], [VehicleName], [Description], [Deposit], [DailyHireCharge], [8HoursHireCharge], [MonthHireCharge], [CCLX], [MoID], [QDFS], [ZiZhong], [ZWS], [ZWBJ], [CSZG], [QiSGD], [ZongKuan], [QL], [HL])
-VALUES (2, N'CDD16', N'1.6吨堆垛车', 1500, 100, 80, 2000, N'电动堆垛车', N'步行式', N'电动', N'1100', N'1600', N'1450', N'1950', N'3300', N'800', N'210x70', N'80x70')
+VALUES (2, N'CDD16', N'1.6吨堆垛车', 1500, 100, 80, 2000, N'电动堆垛车', N'步行式', N'电动', N'1100', N'1600', N'1450', N'1950', N'3300', N'800', N'210x70', N'80x70');
 INSERT INTO [Vehicle] ([VehicleTypeID], [VehicleName], [Description], [Deposit], [DailyHireCharge], [8HoursHireCharge], [MonthHireCharge], [CCLX], [MoID], [QDFS], [ZiZhong], [ZWS], [ZWBJ], [CSZG], [QiSGD], [ZongKuan], [QL], [HL])
-VALUES (3, N'8FBN25', N'2.5吨电动', 2500, 180, 140, 3800, N'电动平衡重', N'坐驾式', N'电动', N'4100', N'2500', N'2000', N'2100', N'3000', N'1150', N'21x8-9', N'18x7-8')
+VALUES (3, N'8FBN25', N'2.5吨电动', 2500, 180, 140, 3800, N'电动平衡重', N'坐驾式', N'电动', N'4100', N'2500', N'2000', N'2100', N'3000', N'1150', N'21x8-9', N'18x7-8');
 GO
 
-INSERT INTO [RShop] ([RShopName]) VALUES (N'总部')
-INSERT INTO [RShop] ([RShopName]) VALUES (N'城东网点')
-INSERT INTO [RShop] ([RShopName]) VALUES (N'城西网点')
+INSERT INTO [RShop] ([RShopName]) VALUES (N'总部');
+INSERT INTO [RShop] ([RShopName]) VALUES (N'城东网点');
+INSERT INTO [RShop] ([RShopName]) VALUES (N'城西网点');
 GO
 
-INSERT INTO [SHUJU] ([MC]) VALUES (N'侧移器')
-INSERT INTO [SHUJU] ([MC]) VALUES (N'纸卷夹')
-INSERT INTO [SHUJU] ([MC]) VALUES (N'软包夹')
+INSERT INTO [SHUJU] ([MC]) VALUES (N'侧移器');
+INSERT INTO [SHUJU] ([MC]) VALUES (N'纸卷夹');
+INSERT INTO [SHUJU] ([MC]) VALUES (N'软包夹');
 GO
 
-INSERT INTO [Employee] ([EmployeeName]) VALUES (N'张伟')
-INSERT INTO [Employee] ([EmployeeName]) VALUES (N'李娜')
-INSERT INTO [Employee] ([EmployeeName]) VALUES (N'王强')
+INSERT INTO [Employee] ([EmployeeName]) VALUES (N'张伟');
+INSERT INTO [Employee] ([EmployeeName]) VALUES (N'李娜');
+INSERT INTO [Employee] ([EmployeeName]) VALUES (N'王强');
 GO
 
-INSERT INTO [CCLX] ([MC]) VALUES (N'电动平衡重')
-INSERT INTO [CCLX] ([MC]) VALUES (N'内燃平衡重')
-INSERT INTO [CCLX] ([MC]) VALUES (N'电动堆垛车')
+INSERT INTO [CCLX] ([MC]) VALUES (N'电动平衡重');
+INSERT INTO [CCLX] ([MC]) VALUES (N'内燃平衡重');
+INSERT INTO [CCLX] ([MC]) VALUES (N'电动堆垛车');
 GO
 
-INSERT INTO [Hire] ([BH], [ZuJin]) VALUES (N'HT20261201', 0)
-INSERT INTO [Hire] ([BH], [ZuJin]) VALUES (N'HT20261202', 0)
+INSERT INTO [Hire] ([BH], [ZuJin]) VALUES (N'HT20261201', 0);
+INSERT INTO [Hire] ([BH], [ZuJin]) VALUES (N'HT20261202', 0);
 GO
 
-INSERT INTO [HWXX] ([BH], [CPLX], [CPMC], [GuiG], [TXM], [PP], [JLDW], [Price], [KCSL], [CK]) VALUES (N'WP001', N'配件', N'液压油', N'18L', N'6901234567001', N'长城', N'桶', 20, 50, N'总仓')
-INSERT INTO [HWXX] ([BH], [CPLX], [CPMC], [GuiG], [TXM], [PP], [JLDW], [Price], [KCSL], [CK]) VALUES (N'WP002', N'配件', N'实心轮胎', N'18x7-8', N'6901234567002', N'正新', N'条', 650, 12, N'总仓')
-INSERT INTO [HWXX] ([BH], [CPLX], [CPMC], [GuiG], [TXM], [PP], [JLDW], [Price], [KCSL], [CK]) VALUES (N'FW001', N'服务', N'上门保养', N'次', N'', N'', N'次', 300, 999, N'总仓')
+INSERT INTO [HWXX] ([BH], [CPLX], [CPMC], [GuiG], [TXM], [PP], [JLDW], [Price], [KCSL], [CK]) VALUES (N'WP001', N'配件', N'液压油', N'18L', N'6901234567001', N'长城', N'桶', 20, 50, N'总仓');
+INSERT INTO [HWXX] ([BH], [CPLX], [CPMC], [GuiG], [TXM], [PP], [JLDW], [Price], [KCSL], [CK]) VALUES (N'WP002', N'配件', N'实心轮胎', N'18x7-8', N'6901234567002', N'正新', N'条', 650, 12, N'总仓');
+INSERT INTO [HWXX] ([BH], [CPLX], [CPMC], [GuiG], [TXM], [PP], [JLDW], [Price], [KCSL], [CK]) VALUES (N'FW001', N'服务', N'上门保养', N'次', N'', N'', N'次', 300, 999, N'总仓');
 GO

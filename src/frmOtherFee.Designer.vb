@@ -493,7 +493,7 @@ Partial Class frmOtherFee
         '
         'DateOnDateTimePicker
         '
-        Me.DateOnDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OtherFeeBindingSource, "DatePut", True))
+        Me.DateOnDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OtherFeeBindingSource, "DatePut", True))
         Me.DateOnDateTimePicker.Location = New System.Drawing.Point(107, 112)
         Me.DateOnDateTimePicker.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DateOnDateTimePicker.Name = "DateOnDateTimePicker"

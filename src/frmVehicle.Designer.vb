@@ -1054,7 +1054,7 @@ Partial Class frmVehicle
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "NSSJ", True))
+        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DataTable1BindingSource, "NSSJ", True))
         Me.DateTimePicker1.Location = New System.Drawing.Point(660, 380)
         Me.DateTimePicker1.Margin = New System.Windows.Forms.Padding(4)
         Me.DateTimePicker1.Name = "DateTimePicker1"
@@ -1221,7 +1221,7 @@ Partial Class frmVehicle
         '
         'DateOnDateTimePicker
         '
-        Me.DateOnDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "DatePurchased", True))
+        Me.DateOnDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DataTable1BindingSource, "DatePurchased", True))
         Me.DateOnDateTimePicker.Location = New System.Drawing.Point(389, 72)
         Me.DateOnDateTimePicker.Margin = New System.Windows.Forms.Padding(4)
         Me.DateOnDateTimePicker.Name = "DateOnDateTimePicker"

@@ -4,7 +4,7 @@
 ' the grid's visible columns and rows out as a table on pages and prints them with
 ' System.Drawing.Printing.PrintDocument on the default printer. Settings the callers
 ' assign but that this simple layout does not need are kept but have no effect:
-' AutoFormat, Columns, ColumnSpace, FixedCols, LastPageMode, PrintType.
+' AutoFormat, Columns, ColumnSpace, LastPageMode, PrintType.
 Imports System.Collections.Generic
 Imports System.ComponentModel
 Imports System.Drawing
@@ -85,6 +85,7 @@ Public Class DGVprint
     Private mRows As List(Of DataGridViewRow)
     Private mNextRow As Integer
     Private mPage As Integer
+    Private mBand As Integer
 
     ''' <summary>Prints the grid. preview: True shows a print preview window first
     ''' (printing from there); False prints straight to the default printer.</summary>
@@ -116,6 +117,7 @@ Public Class DGVprint
             AddHandler doc.BeginPrint, Sub(s, e)
                                            mNextRow = 0
                                            mPage = 0
+                                           mBand = 0
                                        End Sub
             AddHandler doc.PrintPage, AddressOf PrintPage
             If preview Then
@@ -144,19 +146,39 @@ Public Class DGVprint
         Dim area As RectangleF = e.MarginBounds
         Dim grid As DataGridView = mCols(0).DataGridView
 
-        ' Column widths in 1/100 inch, shrunk to the page width when asked.
-        Dim widths(mCols.Count - 1) As Single, total As Single = 0
+        ' Column widths in 1/100 inch, shrunk to the page width when asked, but no further than
+        ' MinFontSize allows. Columns that still don't fit go on later pages in bands, each band
+        ' led by the first FixedCols columns.
+        Dim all(mCols.Count - 1) As Single, sum As Single = 0
         For i As Integer = 0 To mCols.Count - 1
-            widths(i) = mCols(i).Width * 100.0F / 96.0F
+            all(i) = mCols(i).Width * 100.0F / 96.0F
+            sum += all(i)
+        Next
+        Dim baseFont As Font = If(grid.DefaultCellStyle.Font, grid.Font)
+        Dim zoom As Single = 1.0F
+        If ZoomToPaperWidth AndAlso sum > area.Width Then
+            zoom = Math.Max(area.Width / sum, Math.Min(1.0F, MinFontSize / baseFont.SizeInPoints))
+        End If
+        Dim bands As New List(Of List(Of Integer))
+        Dim fixedCount As Integer = Math.Max(0, Math.Min(FixedCols, mCols.Count - 1))
+        Dim nextCol As Integer = fixedCount
+        Do
+            Dim band As New List(Of Integer)(Enumerable.Range(0, fixedCount))
+            Dim w As Single = band.Sum(Function(i) all(i) * zoom)
+            Do While nextCol < mCols.Count AndAlso (band.Count = fixedCount OrElse w + all(nextCol) * zoom <= area.Width)
+                band.Add(nextCol)
+                w += all(nextCol) * zoom
+                nextCol += 1
+            Loop
+            bands.Add(band)
+        Loop While nextCol < mCols.Count
+        Dim cols As List(Of Integer) = bands(mBand)
+        Dim widths(cols.Count - 1) As Single, total As Single = 0
+        For i As Integer = 0 To cols.Count - 1
+            widths(i) = all(cols(i)) * zoom
             total += widths(i)
         Next
-        Dim zoom As Single = 1.0F
-        If ZoomToPaperWidth AndAlso total > area.Width Then zoom = area.Width / total
-        For i As Integer = 0 To widths.Length - 1
-            widths(i) *= zoom
-        Next
-        total *= zoom
-        Dim cellFont As Font = ScaledFont(If(grid.DefaultCellStyle.Font, grid.Font), zoom)
+        Dim cellFont As Font = ScaledFont(baseFont, zoom)
         Dim headFont As Font = ScaledFont(If(grid.ColumnHeadersDefaultCellStyle.Font, grid.Font), zoom)
 
         ' Page header above, page footer below the margin area.
@@ -183,23 +205,23 @@ Public Class DGVprint
         Dim top As Single = y
         Using pen As New Pen(GridColor, 1.0F)
             If withTitle Then
-                Dim headers(mCols.Count - 1) As String
-                For i As Integer = 0 To mCols.Count - 1
-                    headers(i) = mCols(i).HeaderText
+                Dim headers(cols.Count - 1) As String
+                For i As Integer = 0 To cols.Count - 1
+                    headers(i) = mCols(cols(i)).HeaderText
                 Next
-                y += DrawRow(g, pen, headers, Nothing, headFont, area.Left, y, widths, StringAlignment.Center,
+                y += DrawRow(g, pen, headers, Nothing, cols, headFont, area.Left, y, widths, StringAlignment.Center,
                              grid.ColumnHeadersDefaultCellStyle.BackColor, Single.MaxValue)
             End If
             Dim footerH As Single = TextHeight(g, TableFooterFont, TableFooterLeft, TableFooterMiddle, TableFooterRight)
             Dim first As Integer = mNextRow
             While mNextRow < mRows.Count
                 Dim row As DataGridViewRow = mRows(mNextRow)
-                Dim texts(mCols.Count - 1) As String
-                For i As Integer = 0 To mCols.Count - 1
-                    texts(i) = CellText(row.Cells(mCols(i).Index))
+                Dim texts(cols.Count - 1) As String
+                For i As Integer = 0 To cols.Count - 1
+                    texts(i) = CellText(row.Cells(mCols(cols(i)).Index))
                 Next
                 Dim limit As Single = area.Bottom - y - If(mNextRow = mRows.Count - 1, footerH, 0)
-                Dim h As Single = DrawRow(g, pen, texts, row, cellFont, area.Left, y, widths, StringAlignment.Near,
+                Dim h As Single = DrawRow(g, pen, texts, row, cols, cellFont, area.Left, y, widths, StringAlignment.Near,
                                           Color.Empty, If(mNextRow > first, limit, Single.MaxValue))
                 If h < 0 Then Exit While ' does not fit: next page
                 y += h
@@ -212,6 +234,10 @@ Public Class DGVprint
             If b(2) = "1"c Then g.DrawLine(pen, area.Left + total, top, area.Left + total, y)
             If b(3) = "1"c Then g.DrawLine(pen, area.Left, y, area.Left + total, y)
         End Using
+        If mNextRow >= mRows.Count AndAlso mBand < bands.Count - 1 Then
+            mBand += 1
+            mNextRow = 0
+        End If
         e.HasMorePages = mNextRow < mRows.Count
         If Not e.HasMorePages Then
             Line3(g, TableFooterLeft, TableFooterMiddle, TableFooterRight, TableFooterFont, DefaultColor, area.Left, y + 4, area.Width)
@@ -219,7 +245,7 @@ Public Class DGVprint
     End Sub
 
     ''' <summary>Draws one table row; returns its height, or -1 (drawing nothing) when it is taller than limit.</summary>
-    Private Function DrawRow(g As Graphics, pen As Pen, texts() As String, row As DataGridViewRow, font As Font,
+    Private Function DrawRow(g As Graphics, pen As Pen, texts() As String, row As DataGridViewRow, cols As List(Of Integer), font As Font,
                              x As Single, y As Single, widths() As Single, align As StringAlignment,
                              back As Color, limit As Single) As Single
         Dim fmt As New StringFormat With {.LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.Character}
@@ -234,7 +260,7 @@ Public Class DGVprint
         If h > limit Then Return -1
         For i As Integer = 0 To texts.Length - 1
             Dim cell As New RectangleF(x, y, widths(i), h)
-            Dim style As DataGridViewCellStyle = If(row Is Nothing, Nothing, row.Cells(mCols(i).Index).InheritedStyle)
+            Dim style As DataGridViewCellStyle = If(row Is Nothing, Nothing, row.Cells(mCols(cols(i)).Index).InheritedStyle)
             Dim fill As Color = If(style Is Nothing, back, style.BackColor)
             If PrintBackColor AndAlso Not fill.IsEmpty AndAlso fill.ToArgb() <> Color.White.ToArgb() Then
                 Using b As New SolidBrush(fill)
