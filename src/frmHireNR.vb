@@ -113,7 +113,7 @@ Public Class frmHireNR
     ''' TextBox8 is copied only when the mode text changes, so it keeps the earlier rent if another
     ''' row is clicked afterwards.
     ''' </summary>
-    Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged, ComboBox1.SelectedIndexChanged
         If ComboBox1.Text = "日租" Then
             TextBox8.Text = PriceTextBox.Text
         End If

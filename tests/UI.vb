@@ -82,6 +82,7 @@ Public NotInheritable Class UI
 
     ''' <summary>Picks an item of a combo box by its text, as a user's click in the list does.</summary>
     Public Shared Sub Pick(ByVal box As ComboBox, ByVal text As String)
+        box.SelectedIndex = -1
         box.SelectedIndex = box.Items.Cast(Of Object)().Select(Function(o) box.GetItemText(o)).ToList().IndexOf(text)
         Application.DoEvents()
     End Sub
