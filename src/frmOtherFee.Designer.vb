@@ -292,6 +292,7 @@ Partial Class frmOtherFee
         Me.ToolStripTextBox1.BackColor = System.Drawing.SystemColors.ScrollBar
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(79, 51)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(79, 0)
         '
         'ToolStripButton5
         '

@@ -641,6 +641,7 @@ Partial Class frmVehicle
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Microsoft YaHei UI", 9.0!)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(79, 51)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(79, 0)
         '
         'ToolStripButton5
         '
