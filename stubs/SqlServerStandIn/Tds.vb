@@ -475,7 +475,7 @@ Module TdsValues
                     If TypeOf v Is String AndAlso CStr(v).Trim() <> "" Then Return DateTime.Parse(CStr(v), inv)
                     Return Nothing
                 Case Else
-                    If TypeOf v Is DateTime Then Return CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fff", inv)
+                    If TypeOf v Is DateTime Then Return ToSqlite(v)
                     If TypeOf v Is Byte() Then Return Encoding.UTF8.GetString(CType(v, Byte()))
                     Return Convert.ToString(v, inv)
             End Select
