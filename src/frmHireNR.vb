@@ -34,6 +34,7 @@ Public Class frmHireNR
         TextBox6.Text = HWXX1DataGridView.CurrentRow.Cells(10).Value.ToString
         TextBox5.Text = HWXX1DataGridView.CurrentRow.Cells(11).Value.ToString
         DescriTextBox.Text = HWXX1DataGridView.CurrentRow.Cells(15).Value.ToString
+        ComboBox1_TextChanged(sender, e)
     End Sub
 
 
@@ -65,24 +66,23 @@ Public Class frmHireNR
         Else
             ah = CSng(frmHire.TextBox8.Text)
             all = CSng(SLTextBox.Text) * CSng(TextBox8.Text)
-            frmHire.TextBox8.Text = CSng(all) + CSng(frmHire.TextBox8.Text)
             Try
                 Me.HireNRTableAdapter.InsertQuery(MCTextBox.Text, BMTextBox.Text, TextBox1.Text, TextBox2.Text, JLDWTextBox.Text, CType(TextBox3.Text, System.Nullable(Of Integer)), CType(SLTextBox.Text, System.Nullable(Of Decimal)), CType(TextBox8.Text, System.Nullable(Of Decimal)), frmHire.BHTextBox.Text)
+                frmHire.TextBox8.Text = CSng(all) + CSng(frmHire.TextBox8.Text)
 
                 ' Reloads the contract's lines on frmHire after the insert so its grid shows the
                 ' new row.
                 frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
                 ' String operands are converted to numbers by late binding. For example, a deposit
-                ' of "2000" and a daily rent of "150" pass -300000.
-                frmHire.HireTableAdapter.UpdateQueryZuJin(-(SLTextBox.Text * PriceTextBox.Text), frmHire.BHTextBox.Text)
+                ' of "2000" and a rent of "150" for the chosen mode pass -300000.
+                frmHire.HireTableAdapter.UpdateQueryZuJin(-(SLTextBox.Text * TextBox8.Text), frmHire.BHTextBox.Text)
+                MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
+                Me.Close()
             Catch ex As System.Data.DBConcurrencyException
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
             Catch ex As System.Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
             End Try
-
-            MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
-            Me.Close()
         End If
 
     End Sub
@@ -110,8 +110,7 @@ Public Class frmHireNR
     End Sub
 
     ''' <summary>
-    ''' TextBox8 is copied only when the mode text changes, so it keeps the earlier rent if another
-    ''' row is clicked afterwards.
+    ''' TextBox8 takes the chosen mode's rent when the mode changes and when another row is clicked.
     ''' </summary>
     Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged, ComboBox1.SelectedIndexChanged
         If ComboBox1.Text = "日租" Then

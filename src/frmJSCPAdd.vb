@@ -4,7 +4,7 @@ Public Class frmJSCPAdd
         Dim BH As String = My.Forms.frmHYJS.TextBox1.Text
         Dim CKD As String = "CKD"
         Dim SKD As String = "SKD"
-        TextBox1.Text = "CKD" & System.DateTime.Now.Year & System.DateTime.Now.Month & System.DateTime.Now.Day & System.DateTime.Now.Hour & System.DateTime.Now.Minute & System.DateTime.Now.Second
+        TextBox1.Text = "CKD" & Format(System.DateTime.Now, "yyyyMMddHHmmss")
     End Sub
 
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
@@ -22,6 +22,10 @@ Public Class frmJSCPAdd
         End If
         If Me.DataTable1DataGridView.CurrentRow.Cells(1).Value = "" Then
             MsgBox("请选择一项服务。", MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
+        If Not IsNumeric(Me.PriceTextBox.Text) Then
+            MsgBox("服务价格为空。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         ' The number in TextBox1 is the shared key tying the slip, its line and the receivable

@@ -73,9 +73,7 @@ Public Class frmOtherFee
         Em()
         DateOnDateTimePicker.Value = Today
 
-        ' Month, day, hour, minute and second are joined without zero padding, so the number's
-        ' length varies, and month 1 with day 12 gives "112", the same as month 11 with day 2.
-        BHTextBox.Text = "OTFD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        BHTextBox.Text = "OTFD" & Format(Date.Now, "yyyyMMddHHmmss")
 
         Button1.Visible = True
         Button2.Visible = True
@@ -119,14 +117,13 @@ Public Class frmOtherFee
             ' row in the grid and navigator.
             OtherFeeTableAdapter.Fill(DrabeDexDataSet1.OtherFee)
             MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示")
+            Button1.Visible = False
+            Button2.Visible = False
         Catch exect As DBConcurrencyException
             MsgBox(exect.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
-        ' This runs after the Try, so Save and Cancel are hidden even when the insert failed.
-        Button1.Visible = False
-        Button2.Visible = False
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -159,13 +156,13 @@ Public Class frmOtherFee
             ' The grid is refilled for the same reason as after an insert.
             OtherFeeTableAdapter.Fill(DrabeDexDataSet1.OtherFee)
             MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示")
+            Button3.Visible = False
+            Button4.Visible = False
         Catch exect As DBConcurrencyException
             MsgBox(exect.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
-        Button3.Visible = False
-        Button4.Visible = False
     End Sub 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Refilling reloads from the database, which drops any values typed into the bound

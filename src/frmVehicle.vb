@@ -121,6 +121,7 @@ Public Class frmVehicle
     ''' </summary>
     Private Sub QK()
         TextBox1.Text = ""
+        TextBox2.Text = ""
         TextBox3.Text = ""
         TextBox4.Text = ""
         TextBox5.Text = ""
@@ -200,16 +201,15 @@ Public Class frmVehicle
             ' Reloads the grid so the new row and its database ID show up. ClearBeforeFill drops
             ' the old rows first.
             Me.DataTable1TableAdapter.Fill(Me.DrabeDexDataSet1.DataTable1)
-
+            MsgBox("记录已经成功添加", vbExclamation, "提示")
+            Button1.Visible = False
+            Button2.Visible = False
+            ComboBox2.Enabled = False
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
-        MsgBox("记录已经成功添加", vbExclamation, "提示")
-        Button1.Visible = False
-        Button2.Visible = False
-        ComboBox2.Enabled = False
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         '放弃
@@ -265,15 +265,15 @@ Public Class frmVehicle
             ' argument to pick the record.
             VehicleItemTableAdapter.UpdateQuery(Label26.Text, TextBox1.Text, DateOnDateTimePicker.Value, TextBox2.Text, StatusTextBox.Text, TextBox4.Text, TextBox3.Text, DescriTextBox.Text, BMComboBox.Text, JBRComboBox.Text, TextBox21.Text, TextBox16.Text, TextBox17.Text, DateTimePicker1.Value, TextBox7.Text, TextBox6.Text, TextBox10.Text, TextBox8.Text, TextBox9.Text, TextBox11.Text, TextBox5.Text, TextBox20.Text, TextBox18.Text, TextBox12.Text, TextBox13.Text, TextBox14.Text, TextBox15.Text, TextBox19.Text, ComboBox5.Text, TextBox22.Text)
             Me.DataTable1TableAdapter.Fill(Me.DrabeDexDataSet1.DataTable1)
+            MsgBox("记录已经成功修改", vbExclamation, "提示")
+            Button3.Visible = False
+            Button4.Visible = False
+            ComboBox2.Enabled = False
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
-        MsgBox("记录已经成功修改", vbExclamation, "提示")
-        Button3.Visible = False
-        Button4.Visible = False
-        ComboBox2.Enabled = False
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         '放弃

@@ -3,11 +3,11 @@
 ''' tests that need some to exist.
 ''' </summary>
 Public NotInheritable Class Fleet
-    ''' <summary>Adds one forklift of model CPD15 (VehicleID 1, brand 合力) and returns its serial number.</summary>
-    Public Shared Function Add(ByVal status As String, Optional ByVal branch As String = "总部") As String
+    ''' <summary>Adds one forklift, by default of model CPD15 (VehicleID 1, brand 合力), and returns its serial number.</summary>
+    Public Shared Function Add(ByVal status As String, Optional ByVal branch As String = "总部", Optional ByVal model As Integer = 1) As String
         Dim sn = Db.NewKey("SN")
         Dim ta As New drabeDexDataSet1TableAdapters.VehicleItemTableAdapter()
-        ta.InsertQuery(1, sn, Today, 50000D, status, "坐驾式", "DP1", "", branch, "张伟", "", 0.0, 500.0, Today, "1500", "2800", "3000", "1900", "2050", "1080", "电动", "", "", "18x7-8", "15x4.5-8", "", "", "", "电动平衡重")
+        ta.InsertQuery(model, sn, Today, 50000D, status, "坐驾式", "DP1", "", branch, "张伟", "", 0.0, 500.0, Today, "1500", "2800", "3000", "1900", "2050", "1080", "电动", "", "", "18x7-8", "15x4.5-8", "", "", "", "电动平衡重")
         Return sn
     End Function
 

@@ -11,11 +11,15 @@ Public Class HireTests
         Assert.Equal(bh, hire.BHTextBox.Text)
         hire.Button1.PerformClick()
         Dim f = UI.Screen(Of frmHireNR)()
+        ClickForklift(f, sn)
+        Return f
+    End Function
+
+    Private Shared Sub ClickForklift(ByVal f As frmHireNR, ByVal sn As String)
         Dim line = f.HWXX1DataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(4).Value) = sn)
         f.HWXX1DataGridView.CurrentCell = line.Cells(2)
         UI.Raise(f.HWXX1DataGridView, "OnClick")
-        Return f
-    End Function
+    End Sub
 
     <Fact>
     Public Sub Save_adds_the_forklift_to_the_contract_and_updates_its_rent()
@@ -72,13 +76,23 @@ Public Class HireTests
                        f.Button1.PerformClick()
                    Next
                    Assert.Equal({"叉车厂牌不能为空！", "叉车型号不能为空！", "押金不能为空", "类型错误", "租赁模式不能为空", "租金不能为空", "类型错误", "类型错误"}, UI.Messages)
+                   ' An insert that fails shows its error alone, keeps the screen open and leaves the total.
+                   Dim hire = UI.Screen(Of frmHire)()
+                   Dim total = hire.TextBox8.Text
+                   f.PriceTextBox.Text = "150"
+                   f.TextBox3.Text = "三米"
+                   f.Button1.PerformClick()
+                   Assert.Equal(9, UI.Messages.Count)
+                   Assert.False(f.IsDisposed)
+                   Assert.Equal(total, hire.TextBox8.Text)
                    Assert.Null(Db.Scalar("SELECT HireNRID FROM HireNR WHERE SerialNumber = @p0", "SN-X"))
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub The_mode_chooses_the_rent()
+    Public Sub The_mode_chooses_the_rent_of_the_clicked_forklift()
         Dim sn = Fleet.Add("待租")
+        Dim sn2 = Fleet.Add("待租", model:=2)
         UI.Run(Sub(main)
                    Dim f = AddLine(main, "HT20261202", sn)
                    Dim rent = Function(mode As String) As Decimal
@@ -86,6 +100,12 @@ Public Class HireTests
                                   Return CDec(f.TextBox8.Text)
                               End Function
                    Assert.Equal({150D, 120D, 3000D}, {rent("日租"), rent("台班"), rent("月租")})
+                   UI.Pick(f.ComboBox1, "台班")
+                   ClickForklift(f, sn2)
+                   Assert.Equal(160D, CDec(f.TextBox8.Text))
+                   f.Button1.PerformClick()
+                   Assert.Equal(160D, CDec(Db.Scalar("SELECT ZuJin FROM HireNR WHERE SerialNumber = @p0", sn2)))
+                   Assert.Equal(-(3000D * 160D), CDec(Db.Scalar("SELECT ZuJin FROM Hire WHERE BH = @p0", "HT20261202")))
                End Sub)
     End Sub
 End Class

@@ -86,7 +86,12 @@ Public Class OtherFeeTests
                    f.Button1.PerformClick()
                    UI.Pick(f.SNComboBox, sn)
                    f.Button1.PerformClick()
-                   Assert.Equal({"费用单编号不能为空", "费用名称不能为空", "自编号不能为空", "经办人不能为空"}, UI.Messages)
+                   UI.Pick(f.EmployeeNameComboBox, "王强")
+                   f.FeeFixTextBox.Text = "八十"
+                   f.Button1.PerformClick()
+                   Assert.Equal({"费用单编号不能为空", "费用名称不能为空", "自编号不能为空", "经办人不能为空"}, UI.Messages.Take(4))
+                   Assert.Equal(5, UI.Messages.Count)
+                   Assert.True(f.Button1.Visible)
                    Assert.Null(Db.Scalar("SELECT OtherFeeID FROM OtherFee WHERE VehicleItemID = @p0", sn))
                End Sub)
     End Sub
@@ -116,6 +121,10 @@ Public Class OtherFeeTests
                    Assert.Equal(260D, CDec(Db.Scalar("SELECT QTF FROM YZHS WHERE BH = @p0 AND VehicleItemID = @p1", bh, sn)))
                    Assert.False(f.Button4.Visible)
                    f.ToolStripButton2.PerformClick()
+                   f.FeeFixTextBox.Text = "九百"
+                   f.Button4.PerformClick()
+                   Assert.Equal(2, UI.Messages.Count)
+                   Assert.True(f.Button4.Visible)
                    f.FeeFixTextBox.Text = "999"
                    f.Button3.PerformClick()
                    Assert.Equal(260D, CDec(Db.Scalar("SELECT Fee FROM OtherFee WHERE OtherFeeID = @p0", id)))

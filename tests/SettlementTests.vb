@@ -52,19 +52,23 @@ Public Class SettlementTests
     End Sub
 
     <Fact>
-    Public Sub Choose_needs_a_chosen_item()
+    Public Sub Choose_needs_a_chosen_item_with_a_price()
         Dim bh = Db.NewKey("FW")
+        Dim unpriced = Db.NewKey("WP")
         Db.Table("INSERT INTO HWXX (BH, CPLX, CPMC, Price, KCSL, CK) VALUES (@p0, '', N'未分类', 10, 1, N'总仓')", bh)
+        Db.Table("INSERT INTO HWXX (BH, CPLX, CPMC, KCSL, CK) VALUES (@p0, N'配件', N'未定价', 1, N'总仓')", unpriced)
         Try
             UI.Run(Sub(main)
                        Dim f = OpenAdd(main, Db.NewKey("HY"))
                        Choose(f, bh)
                        f.Button1.PerformClick()
-                       Assert.Equal({"请选择一项服务。"}, UI.Messages)
+                       Choose(f, unpriced)
+                       f.Button1.PerformClick()
+                       Assert.Equal({"请选择一项服务。", "服务价格为空。"}, UI.Messages)
                        Assert.Null(Db.Scalar("SELECT CKDID FROM CKD WHERE BH = @p0", f.TextBox1.Text))
                    End Sub)
         Finally
-            Db.Table("DELETE FROM HWXX WHERE BH = @p0", bh)
+            Db.Table("DELETE FROM HWXX WHERE BH IN (@p0, @p1)", bh, unpriced)
         End Try
     End Sub
 

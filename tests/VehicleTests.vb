@@ -110,6 +110,12 @@ Public Class VehicleTests
                    Next
                    Assert.Equal({"叉车厂牌不能为空", "叉车类型不能为空", "叉车类型不能为空", "自编号不能为空", "经办人不能为空", "所属分部不能为空"}, UI.Messages)
                    Assert.True(f.Button1.Visible)
+                   ' A save that fails shows the error alone and keeps the entry open.
+                   UI.Pick(f.BMComboBox, "总部")
+                   f.TextBox2.Text = "五万"
+                   f.Button1.PerformClick()
+                   Assert.Equal(7, UI.Messages.Count)
+                   Assert.True(f.Button1.Visible)
                End Sub)
     End Sub
 
@@ -133,6 +139,10 @@ Public Class VehicleTests
                    Assert.Equal(1, CInt(row("VehicleID")))
                    Assert.False(f.Button3.Visible)
                    f.ToolStripButton2.PerformClick()
+                   f.TextBox2.Text = "五万"
+                   f.Button3.PerformClick()
+                   Assert.Equal(2, UI.Messages.Count)
+                   Assert.True(f.Button3.Visible)
                    f.StatusTextBox.Text = "报废"
                    f.Button4.PerformClick()
                    Assert.Equal("维修", CStr(Db.Scalar("SELECT Status FROM VehicleItem WHERE VehicleItemID = @p0", id)))
