@@ -68,7 +68,7 @@ Public Class frmHireNR
             all = CSng(SLTextBox.Text) * CSng(TextBox8.Text)
             Try
                 Me.HireNRTableAdapter.InsertQuery(MCTextBox.Text, BMTextBox.Text, TextBox1.Text, TextBox2.Text, JLDWTextBox.Text, CType(TextBox3.Text, System.Nullable(Of Integer)), CType(SLTextBox.Text, System.Nullable(Of Decimal)), CType(TextBox8.Text, System.Nullable(Of Decimal)), frmHire.BHTextBox.Text)
-                frmHire.TextBox8.Text = CSng(all) + CSng(frmHire.TextBox8.Text)
+                frmHire.TextBox8.Text = CSng(all) + ah
 
                 ' Reloads the contract's lines on frmHire after the insert so its grid shows the
                 ' new row.
