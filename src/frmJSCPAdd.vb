@@ -1,9 +1,6 @@
 Public Class frmJSCPAdd
     Private Sub frmJSCPAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DataTable1TableAdapter.Fill(Me.DrabeDexDataSet5.DataTable1)
-        Dim BH As String = My.Forms.frmHYJS.TextBox1.Text
-        Dim CKD As String = "CKD"
-        Dim SKD As String = "SKD"
         TextBox1.Text = "CKD" & Format(System.DateTime.Now, "yyyyMMddHHmmss")
     End Sub
 
