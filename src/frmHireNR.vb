@@ -43,11 +43,9 @@ Public Class frmHireNR
 
         ' Checks run in order and stop at the first failure; nothing is written until all pass.
         If BMTextBox.Text = "" Then
-            Dim str As String = "叉车厂牌不能为空！"
-            MsgBox(str, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("叉车厂牌不能为空！", MsgBoxStyle.Exclamation, "提示 ")
         ElseIf MCTextBox.Text = "" Then
-            Dim str As String = "叉车型号不能为空！"
-            MsgBox(str, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("叉车型号不能为空！", MsgBoxStyle.Exclamation, "提示 ")
         ElseIf SLTextBox.Text = "" Then
             MsgBox("押金不能为空", MsgBoxStyle.Exclamation, "提示 ")
         ElseIf Not IsNumeric(SLTextBox.Text) Then
@@ -67,7 +65,7 @@ Public Class frmHireNR
             ah = CSng(frmHire.TextBox8.Text)
             all = CSng(SLTextBox.Text) * CSng(TextBox8.Text)
             Try
-                Me.HireNRTableAdapter.InsertQuery(MCTextBox.Text, BMTextBox.Text, TextBox1.Text, TextBox2.Text, JLDWTextBox.Text, CType(TextBox3.Text, System.Nullable(Of Integer)), CType(SLTextBox.Text, System.Nullable(Of Decimal)), CType(TextBox8.Text, System.Nullable(Of Decimal)), frmHire.BHTextBox.Text)
+                Me.HireNRTableAdapter.InsertQuery(MCTextBox.Text, BMTextBox.Text, TextBox1.Text, TextBox2.Text, JLDWTextBox.Text, TextBox3.Text, SLTextBox.Text, TextBox8.Text, frmHire.BHTextBox.Text)
                 frmHire.TextBox8.Text = CSng(all) + ah
 
                 ' Reloads the contract's lines on frmHire after the insert so its grid shows the
@@ -95,7 +93,6 @@ Public Class frmHireNR
         ' Even rows (0, 2, …) get AntiqueWhite and odd rows PowderBlue.
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
-            Return
         Else
             e.CellStyle.BackColor = Color.PowderBlue
         End If
