@@ -27,16 +27,16 @@ Public Class frmVehicle
     Public Sub CCLXShow()
         ComboBox5.Items.Clear()
         Dim DBCall As New eCommDBCall
-        Dim sessionStaff As Collection = DBCall.ShowCCLX()
-        For Each CCLX As CCLX In sessionStaff
+        Dim DataCall As Collection = DBCall.ShowCCLX()
+        For Each CCLX As CCLX In DataCall
             ComboBox5.Items.Add(CCLX.MC)
         Next
     End Sub
     Public Sub CLLXShow()
         ComboBox1.Items.Clear()
         Dim DBCall As New eCommDBCall
-        Dim sessionStaff As Collection = DBCall.ShowVeType()
-        For Each VehicleType As VehicleType In sessionStaff
+        Dim DataCall As Collection = DBCall.ShowVeType()
+        For Each VehicleType As VehicleType In DataCall
             ComboBox1.Items.Add(VehicleType.VehicleTypeName)
         Next
     End Sub
@@ -287,9 +287,7 @@ Public Class frmVehicle
         Dim ret
         ' TextBox22 shows VehicleItemID of the current row. It is empty when the list has no rows.
         If TextBox22.Text = "" Then
-            Dim sWarningText As String
-            sWarningText = "内容为空！删除无法进行。"
-            MsgBox(sWarningText, vbExclamation + vbOKOnly, "提示 ")
+            MsgBox("内容为空！删除无法进行。", vbExclamation + vbOKOnly, "提示 ")
             Exit Sub
         Else
             ' Defaults to No so that pressing Enter does not delete.
@@ -298,7 +296,6 @@ Public Class frmVehicle
                 VehicleItemTableAdapter.DeleteQuery(CInt(TextBox22.Text))
                 Me.DataTable1TableAdapter.Fill(DrabeDexDataSet1.DataTable1)
                 MsgBox("记录已经成功删除", vbExclamation, "提示")
-            Else
             End If
         End If
     End Sub
@@ -357,12 +354,12 @@ Public Class frmVehicle
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         Dim DBCall As New eCommDBCall
-        Dim sessionStaff As New Collection
-        Dim Data As New Vehicle
+        Dim DataCall As Collection
+        Dim Data As Vehicle
         ' Copies the specs of the chosen model into the form. When several vehicles share the
         ' name, the last one wins. When none match, the fields stay as they were.
-        sessionStaff = DBCall.ShowVeByVeName(ComboBox2.Text)
-        For Each Data In sessionStaff
+        DataCall = DBCall.ShowVeByVeName(ComboBox2.Text)
+        For Each Data In DataCall
             TextBox6.Text = Data.ZiZhong
             TextBox7.Text = Data.ZWS
             TextBox8.Text = Data.ZWBJ
