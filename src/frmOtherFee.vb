@@ -119,8 +119,8 @@ Public Class frmOtherFee
             MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示")
             Button1.Visible = False
             Button2.Visible = False
-        Catch exect As DBConcurrencyException
-            MsgBox(exect.Message, MsgBoxStyle.Exclamation, "提示")
+        Catch ex As DBConcurrencyException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
@@ -158,8 +158,8 @@ Public Class frmOtherFee
             MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示")
             Button3.Visible = False
             Button4.Visible = False
-        Catch exect As DBConcurrencyException
-            MsgBox(exect.Message, MsgBoxStyle.Exclamation, "提示")
+        Catch ex As DBConcurrencyException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
@@ -187,7 +187,7 @@ Public Class frmOtherFee
     End Sub
 
     Private Sub frmOtherFee_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        Me.YZHSTableAdapter.Connection.close()
+        Me.YZHSTableAdapter.Connection.Close()
         Me.OtherFeeTableAdapter.Connection.Close()
     End Sub
 
